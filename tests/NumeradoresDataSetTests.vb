@@ -33,20 +33,34 @@ Public Class NumeradoresDataSetTests
         Assert.Equal("B", b.LCN)
     End Sub
 
-    Private Shared Function IdaYVueltaXml(Of T)(ByVal valor As T) As T
-        Dim serializador As New XmlSerializer(GetType(T))
+    Private Shared Function IdaYVueltaXml(ByVal valor As Object) As Object
+        Dim serializador As New XmlSerializer(valor.GetType())
         Dim texto As New StringWriter()
         serializador.Serialize(texto, valor)
-        Return CType(serializador.Deserialize(New StringReader(texto.ToString())), T)
+        Return serializador.Deserialize(New StringReader(texto.ToString()))
     End Function
 
-    Private Shared Function IdaYVueltaBinaria(Of T)(ByVal valor As T) As T
+    Private Shared Function IdaYVueltaBinaria(ByVal valor As Object) As Object
         Dim formateador As New BinaryFormatter()
         Dim flujo As New MemoryStream()
         formateador.Serialize(flujo, valor)
         flujo.Position = 0
-        Return CType(formateador.Deserialize(flujo), T)
+        Return formateador.Deserialize(flujo)
     End Function
+
+    ' A round trip of the data set with each SchemaSerializationMode, and of a table that stands alone.
+    Private Shared Sub AssertIdaYVuelta(ByVal idaYVuelta As Func(Of Object, Object))
+        For Each modo In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
+            Dim ds = NuevoDataSet()
+            ds.SchemaSerializationMode = modo
+            Dim vuelto = CType(idaYVuelta(ds), NumeradoresDataSet)
+            AssertNumeradores(vuelto.Numeradores)
+            Assert.Same(vuelto.Tables("Numeradores"), vuelto.Numeradores)
+        Next
+        Dim sola As New NumeradoresDataSet.NumeradoresDataTable()
+        AgregarNumeradores(sola)
+        AssertNumeradores(CType(idaYVuelta(sola), NumeradoresDataSet.NumeradoresDataTable))
+    End Sub
 
     <Fact>
     Public Sub CrearDataSet_TieneLaTablaConSusColumnasYClave()
@@ -183,31 +197,11 @@ Public Class NumeradoresDataSetTests
         Dim leido As New NumeradoresDataSet()
         leido.ReadXml(New StringReader(texto.ToString()))
         AssertNumeradores(leido.Numeradores)
-
-        For Each modo In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            ds.SchemaSerializationMode = modo
-            Dim vuelto = IdaYVueltaXml(ds)
-            AssertNumeradores(vuelto.Numeradores)
-            Assert.Same(vuelto.Tables("Numeradores"), vuelto.Numeradores)
-        Next
-
-        Dim sola As New NumeradoresDataSet.NumeradoresDataTable()
-        AgregarNumeradores(sola)
-        AssertNumeradores(IdaYVueltaXml(sola))
+        AssertIdaYVuelta(AddressOf IdaYVueltaXml)
     End Sub
 
     <Fact>
     Public Sub Formateador_IdaYVueltaConYSinEsquemaYTablaSola()
-        For Each modo In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
-            Dim ds = NuevoDataSet()
-            ds.SchemaSerializationMode = modo
-            Dim vuelto = IdaYVueltaBinaria(ds)
-            AssertNumeradores(vuelto.Numeradores)
-            Assert.Same(vuelto.Tables("Numeradores"), vuelto.Numeradores)
-        Next
-
-        Dim sola As New NumeradoresDataSet.NumeradoresDataTable()
-        AgregarNumeradores(sola)
-        AssertNumeradores(IdaYVueltaBinaria(sola))
+        AssertIdaYVuelta(AddressOf IdaYVueltaBinaria)
     End Sub
 End Class
